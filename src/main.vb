@@ -27,7 +27,7 @@ Public Class main
 
     End Sub
 
-    Private Sub points_browse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles points_browse.Click
+    Private Sub points_browse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles points_browse.Click, creer_points.Click
         Dim i, j As Integer
         Dim ouvrir As DialogResult
         Dim npoints As String
@@ -79,14 +79,10 @@ Public Class main
             ' sauvegarder_config writes them. Only the first character of the value line is
             ' tested, so an empty line or end of file throws here.
             buf = Flecture.ReadLine.ToCharArray()(0)
-            If buf = "O" Or buf = "o" Then ' Plein Ecran ?
-                pleinecran.Checked = True
-            End If
+            pleinecran.Checked = (buf = "O" Or buf = "o") ' Plein Ecran ?
             Flecture.ReadLine() 'lecture de la ligne commentaire (Tracage multiple?)
             buf = Flecture.ReadLine.ToCharArray()(0)
-            If buf = "O" Or buf = "o" Then ' Tracage multiple ?
-                tmultiple_active.Checked = True
-            End If
+            tmultiple_active.Checked = (buf = "O" Or buf = "o") ' Tracage multiple ?
 
             Flecture.ReadLine() 'lecture de la ligne de commentaire (nuances de couleur?)
             chaine = Flecture.ReadLine()
@@ -433,8 +429,8 @@ Public Class main
         sauvegarder_config(Application.StartupPath + "\fractor\donnees.txt")
         ' The working directory is the renderer's folder, so relative paths in the configuration
         ' resolve there, such as galerie\ and clrscle.fc.
-        fp.StartInfo.WorkingDirectory = Application.StartupPath + "\fractor\"
-        fp.StartInfo.FileName = Application.StartupPath + "\fractor\fractor2d.exe"
+        fp.StartInfo.WorkingDirectory = Path.Combine(Application.StartupPath, "fractor")
+        fp.StartInfo.FileName = Path.Combine(Application.StartupPath, "fractor", "fractor2d.exe")
         fp.Start()
     End Sub
 
