@@ -29,7 +29,8 @@ Public Class LaunchTests
         Colours().rd.Value = 250 : Colours().gd.Value = 0 : Colours().bd.Value = 100
         Colours().rmin.Value = 1 : Colours().rmax.Value = 10 : Colours().bmin.Value = 3 : Colours().bmax.Value = 3
         Answer(Launch(f, f.lancer), Press("No"))
-        Assert.Equal({"E;250;0;100;1;10;-20;20;3;3", "J"}, {Written("donnees.txt")(5), Written("donnees.txt")(7)})
+        Dim config = Written("donnees.txt")
+        Assert.Equal({"E;250;0;100;1;10;-20;20;3;3", "J"}, {config(5), config(7)})
         Assert.Equal(0, f.fp.ExitCode)
         Dim scale = Written("clrscle.fc")
         Assert.Equal({"250;0;100", "103"}, {scale(0), scale(1).Split(";"c)(2)})
