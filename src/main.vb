@@ -45,8 +45,8 @@ Public Class main
             Next
 
             tmultiple_debut.Text = "1"
-            ' Draws are numbered from 1, so the range 1..npoints covers every line just written.
-            tmultiple_fin.Text = npoints
+            ' Draws are numbered from 1, so the range 1..j covers every line just written.
+            tmultiple_fin.Text = j
             FileClose(1)
         End If
     End Sub
@@ -74,157 +74,160 @@ Public Class main
             fichier = OpenFileDialog.FileName
             If fichier = "" Then Exit Sub
             Flecture = File.OpenText(fichier)
-            Flecture.ReadLine() 'lecture de la ligne commentaire (Plein Ecran?)
-            ' Each setting is a comment line followed by a value line, in the order
-            ' sauvegarder_config writes them. Only the first character of the value line is
-            ' tested, so an empty line or end of file throws here.
-            buf = Flecture.ReadLine.ToCharArray()(0)
-            pleinecran.Checked = (buf = "O" Or buf = "o") ' Plein Ecran ?
-            Flecture.ReadLine() 'lecture de la ligne commentaire (Tracage multiple?)
-            buf = Flecture.ReadLine.ToCharArray()(0)
-            tmultiple_active.Checked = (buf = "O" Or buf = "o") ' Tracage multiple ?
+            Try
+                Flecture.ReadLine() 'lecture de la ligne commentaire (Plein Ecran?)
+                ' Each setting is a comment line followed by a value line, in the order
+                ' sauvegarder_config writes them. Only the first character of the value line is
+                ' tested, so an empty line or end of file throws here.
+                buf = Flecture.ReadLine.ToCharArray()(0)
+                pleinecran.Checked = (buf = "O" Or buf = "o") ' Plein Ecran ?
+                Flecture.ReadLine() 'lecture de la ligne commentaire (Tracage multiple?)
+                buf = Flecture.ReadLine.ToCharArray()(0)
+                tmultiple_active.Checked = (buf = "O" Or buf = "o") ' Tracage multiple ?
 
-            Flecture.ReadLine() 'lecture de la ligne de commentaire (nuances de couleur?)
-            chaine = Flecture.ReadLine()
+                Flecture.ReadLine() 'lecture de la ligne de commentaire (nuances de couleur?)
+                chaine = Flecture.ReadLine()
 
-            ' tableau de nuances
-            buf = chaine.ToCharArray()(0)
-            ' The scale letters are case-insensitive here. The fractal type letters further down
-            ' are case-sensitive, because M/m and J/j name different types.
-            If buf = "G" Or buf = "g" Then ' gris-> echellebn
-                echellebn.Checked = True
-            End If
-            If buf = "C" Or buf = "c" Then ' coin -> echellec
-                echellec.Checked = True
-            End If
-            If buf = "I" Or buf = "i" Then ' Noir->blanc -> echellenb
-                echellenb.Checked = True
-            End If
-            If buf = "H" Or buf = "h" Then ' HSL -> echelleh
-                echelleh.Checked = True
-            End If
-            If buf = "E" Or buf = "e" Then ' Semi-random
-                echellesa.Checked = True
-                ' Expects E followed by nine fields: rd, gd, bd, then the min/max pairs for r, g
-                ' and b. These are written and read in the current culture, unlike the type line.
-                tabstr2 = chaine.Split(";")
-                Decimal.TryParse(tabstr2(1), rcolors.rd.Value)
-                Decimal.TryParse(tabstr2(2), rcolors.gd.Value)
-                Decimal.TryParse(tabstr2(3), rcolors.bd.Value)
-
-                Decimal.TryParse(tabstr2(4), rcolors.rmin.Value)
-                Decimal.TryParse(tabstr2(5), rcolors.rmax.Value)
-                Decimal.TryParse(tabstr2(6), rcolors.gmin.Value)
-                Decimal.TryParse(tabstr2(7), rcolors.gmax.Value)
-                Decimal.TryParse(tabstr2(8), rcolors.bmin.Value)
-                Decimal.TryParse(tabstr2(9), rcolors.bmax.Value)
-
-            End If
-            If buf = "N" Or buf = "n" Then ' couleurs externes ->echellee
-                echellee.Checked = True
-                ' Drops only the leading "N;", so the rest of the line, including any further ';',
-                ' becomes the path.
-                echelle.Text = chaine.Remove(0, 2)
-            End If
-
-
-            Flecture.ReadLine() 'lecture de la ligne de commentaire (type fractale)
-            chaine = Flecture.ReadLine
-            tabstr = chaine.Split(";")
-            buf = chaine.ToCharArray()(0)
-            ' Setting ftype.Text raises TextChanged, and ftype_CheckedChanged then resets niter
-            ' and jmpval and may clear tmultiple_active. The values below must be assigned after
-            ' ftype.Text, or the handler's defaults would replace them.
-            niter.Enabled = False
-            jmpval.Enabled = False
-            If buf = "M" Then
-                ftype.Text = "Mandelbrot"
-            End If
-            If buf = "m" Then
-                ftype.Text = "Reverse Mandelbrot"
-                jmpval.Enabled = True
-                jmpval.Value = 1
-                ' Parsed with en-GB, which uses '.' as the decimal point. This matches the
-                ' Replace(",", ".") applied when saving, whatever the machine's culture.
-                Decimal.TryParse(tabstr(1), Globalization.NumberStyles.AllowDecimalPoint, englishculture, jmpval.Value)
-                niter.Enabled = True
-                niter.Value = 8
-                Integer.TryParse(tabstr(2), niter.Value)
-            End If
-            If buf = "J" Then
-                ftype.Text = "Julia"
-            End If
-            If buf = "j" Then
-                ftype.Text = "Reverse Julia"
-                jmpval.Enabled = True
-                jmpval.Value = 1
-                Decimal.TryParse(tabstr(1), Globalization.NumberStyles.AllowDecimalPoint, englishculture, jmpval.Value)
-                niter.Enabled = True
-                niter.Value = 8
-                Integer.TryParse(tabstr(2), niter.Value)
-            End If
-            If buf = "B" Or buf = "b" Then
-                ftype.Text = "Buddhabrot"
-                jmpval.Enabled = True
-                jmpval.Value = 1
-                Decimal.TryParse(tabstr(1), Globalization.NumberStyles.AllowDecimalPoint, englishculture, jmpval.Value)
-                niter.Enabled = True
-                niter.Value = 8
-                Integer.TryParse(tabstr(2), niter.Value)
-            End If
-            If buf = "U" Or buf = "u" Then
-                ftype.Text = "Buddhalia"
-                jmpval.Enabled = True
-                jmpval.Value = 1
-                Decimal.TryParse(tabstr(1), Globalization.NumberStyles.AllowDecimalPoint, englishculture, jmpval.Value)
-                niter.Enabled = True
-                niter.Value = 8
-                Integer.TryParse(tabstr(2), niter.Value)
-            End If
-
-            Flecture.ReadLine() ' lecture de la ligne de commentaire (Emplacement de sauvegarde (points_.txt))
-            pointssauv.Text = Flecture.ReadLine
-
-            Flecture.ReadLine() ' lecture de la ligne de commentaire (fsortie)
-            fsortie.Text = Flecture.ReadLine()
-
-            Flecture.ReadLine() ' lecture de la ligne de commentaire (fenêtre)
-            tabstr = Flecture.ReadLine.Split(";")
-            vwin_x.Text = tabstr(0)
-            vwin_y.Text = tabstr(1)
-
-            Flecture.ReadLine() ' lecture de la ligne de commentaire (fenêtre x)
-            tabstr = Flecture.ReadLine.Split(";")
-            xmin.Text = tabstr(0)
-            xmax.Text = tabstr(1)
-
-            Flecture.ReadLine() ' lecture de la ligne de commentaire (fenêtre y)
-            tabstr = Flecture.ReadLine.Split(";")
-            ymin.Text = tabstr(0)
-            ymax.Text = tabstr(1)
-
-            Flecture.ReadLine() ' lecture de la ligne de commentaire (paramètres Julia + posibilité de tracages multiples)
-            ' "lia" matches Julia, Reverse Julia and Buddhalia, the only types for which
-            ' sauvegarder_config writes a parameter line. For the other types, no line is read.
-            If ftype.Text.Contains("lia") Then
-                If tmultiple_active.Checked = False Then
-                    tabstr = Flecture.ReadLine.Split(";")
-                    pointcalcul_x.Text = tabstr(0)
-                    pointcalcul_y.Text = tabstr(1)
-                Else
-                    tabstr = Flecture.ReadLine.Split(";")
-                    tmultiple_debut.Text = tabstr(0)
-                    tmultiple_fin.Text = tabstr(1)
-                    points.Text = tabstr(2)
+                ' tableau de nuances
+                buf = chaine.ToCharArray()(0)
+                ' The scale letters are case-insensitive here. The fractal type letters further down
+                ' are case-sensitive, because M/m and J/j name different types.
+                If buf = "G" Or buf = "g" Then ' gris-> echellebn
+                    echellebn.Checked = True
                 End If
-            Else
-                tmultiple_active.Checked = False
-            End If
-            ' Called directly because CheckedChanged is not raised when the loaded value equals
-            ' the current one. This keeps the enabled state of the multiple-mode fields in step
-            ' with the checkbox.
-            tmultiple_active_CheckedChanged(New Object(), New EventArgs())
-            Flecture.Close()
+                If buf = "C" Or buf = "c" Then ' coin -> echellec
+                    echellec.Checked = True
+                End If
+                If buf = "I" Or buf = "i" Then ' Noir->blanc -> echellenb
+                    echellenb.Checked = True
+                End If
+                If buf = "H" Or buf = "h" Then ' HSL -> echelleh
+                    echelleh.Checked = True
+                End If
+                If buf = "E" Or buf = "e" Then ' Semi-random
+                    echellesa.Checked = True
+                    ' Expects E followed by nine fields: rd, gd, bd, then the min/max pairs for r, g
+                    ' and b. These are written and read in the current culture, unlike the type line.
+                    tabstr2 = chaine.Split(";")
+                    Decimal.TryParse(tabstr2(1), rcolors.rd.Value)
+                    Decimal.TryParse(tabstr2(2), rcolors.gd.Value)
+                    Decimal.TryParse(tabstr2(3), rcolors.bd.Value)
+
+                    Decimal.TryParse(tabstr2(4), rcolors.rmin.Value)
+                    Decimal.TryParse(tabstr2(5), rcolors.rmax.Value)
+                    Decimal.TryParse(tabstr2(6), rcolors.gmin.Value)
+                    Decimal.TryParse(tabstr2(7), rcolors.gmax.Value)
+                    Decimal.TryParse(tabstr2(8), rcolors.bmin.Value)
+                    Decimal.TryParse(tabstr2(9), rcolors.bmax.Value)
+
+                End If
+                If buf = "N" Or buf = "n" Then ' couleurs externes ->echellee
+                    echellee.Checked = True
+                    ' Drops only the leading "N;", so the rest of the line, including any further ';',
+                    ' becomes the path.
+                    echelle.Text = chaine.Remove(0, 2)
+                End If
+
+
+                Flecture.ReadLine() 'lecture de la ligne de commentaire (type fractale)
+                chaine = Flecture.ReadLine
+                tabstr = chaine.Split(";")
+                buf = chaine.ToCharArray()(0)
+                ' Setting ftype.Text raises TextChanged, and ftype_CheckedChanged then resets niter
+                ' and jmpval and may clear tmultiple_active. The values below must be assigned after
+                ' ftype.Text, or the handler's defaults would replace them.
+                niter.Enabled = False
+                jmpval.Enabled = False
+                If buf = "M" Then
+                    ftype.Text = "Mandelbrot"
+                End If
+                If buf = "m" Then
+                    ftype.Text = "Reverse Mandelbrot"
+                    jmpval.Enabled = True
+                    jmpval.Value = 1
+                    ' Parsed with en-GB, which uses '.' as the decimal point. This matches the
+                    ' Replace(",", ".") applied when saving, whatever the machine's culture.
+                    Decimal.TryParse(tabstr(1), Globalization.NumberStyles.AllowDecimalPoint, englishculture, jmpval.Value)
+                    niter.Enabled = True
+                    niter.Value = 8
+                    Integer.TryParse(tabstr(2), niter.Value)
+                End If
+                If buf = "J" Then
+                    ftype.Text = "Julia"
+                End If
+                If buf = "j" Then
+                    ftype.Text = "Reverse Julia"
+                    jmpval.Enabled = True
+                    jmpval.Value = 1
+                    Decimal.TryParse(tabstr(1), Globalization.NumberStyles.AllowDecimalPoint, englishculture, jmpval.Value)
+                    niter.Enabled = True
+                    niter.Value = 8
+                    Integer.TryParse(tabstr(2), niter.Value)
+                End If
+                If buf = "B" Or buf = "b" Then
+                    ftype.Text = "Buddhabrot"
+                    jmpval.Enabled = True
+                    jmpval.Value = 1
+                    Decimal.TryParse(tabstr(1), Globalization.NumberStyles.AllowDecimalPoint, englishculture, jmpval.Value)
+                    niter.Enabled = True
+                    niter.Value = 8
+                    Integer.TryParse(tabstr(2), niter.Value)
+                End If
+                If buf = "U" Or buf = "u" Then
+                    ftype.Text = "Buddhalia"
+                    jmpval.Enabled = True
+                    jmpval.Value = 1
+                    Decimal.TryParse(tabstr(1), Globalization.NumberStyles.AllowDecimalPoint, englishculture, jmpval.Value)
+                    niter.Enabled = True
+                    niter.Value = 8
+                    Integer.TryParse(tabstr(2), niter.Value)
+                End If
+
+                Flecture.ReadLine() ' lecture de la ligne de commentaire (Emplacement de sauvegarde (points_.txt))
+                pointssauv.Text = Flecture.ReadLine
+
+                Flecture.ReadLine() ' lecture de la ligne de commentaire (fsortie)
+                fsortie.Text = Flecture.ReadLine()
+
+                Flecture.ReadLine() ' lecture de la ligne de commentaire (fenêtre)
+                tabstr = Flecture.ReadLine.Split(";")
+                vwin_x.Text = tabstr(0)
+                vwin_y.Text = tabstr(1)
+
+                Flecture.ReadLine() ' lecture de la ligne de commentaire (fenêtre x)
+                tabstr = Flecture.ReadLine.Split(";")
+                xmin.Text = tabstr(0)
+                xmax.Text = tabstr(1)
+
+                Flecture.ReadLine() ' lecture de la ligne de commentaire (fenêtre y)
+                tabstr = Flecture.ReadLine.Split(";")
+                ymin.Text = tabstr(0)
+                ymax.Text = tabstr(1)
+
+                Flecture.ReadLine() ' lecture de la ligne de commentaire (paramètres Julia + posibilité de tracages multiples)
+                ' "lia" matches Julia, Reverse Julia and Buddhalia, the only types for which
+                ' sauvegarder_config writes a parameter line. For the other types, no line is read.
+                If ftype.Text.Contains("lia") Then
+                    If tmultiple_active.Checked = False Then
+                        tabstr = Flecture.ReadLine.Split(";")
+                        pointcalcul_x.Text = tabstr(0)
+                        pointcalcul_y.Text = tabstr(1)
+                    Else
+                        tabstr = Flecture.ReadLine.Split(";")
+                        tmultiple_debut.Text = tabstr(0)
+                        tmultiple_fin.Text = tabstr(1)
+                        points.Text = tabstr(2)
+                    End If
+                Else
+                    tmultiple_active.Checked = False
+                End If
+                ' Called directly because CheckedChanged is not raised when the loaded value equals
+                ' the current one. This keeps the enabled state of the multiple-mode fields in step
+                ' with the checkbox.
+                tmultiple_active_CheckedChanged(New Object(), New EventArgs())
+            Finally
+                Flecture.Close()
+            End Try
         End If
 
 
@@ -321,16 +324,16 @@ Public Class main
         echellesa.Checked = True
     End Sub
 
-    Private Sub sauvegarder_config(ByVal fichier As String)
+    Private Function sauvegarder_config(ByVal fichier As String) As Boolean
 
         Dim msgb As MsgBoxResult
 
-        ' Choosing Cancel returns before the file is opened, so an existing file at this path is
-        ' left as it was.
+        ' Choosing Cancel returns False before the file is opened, so an existing file at this path
+        ' is left as it was and lancer_Click starts no renderer.
         If ftype.Text.Contains("Reverse") AndAlso niter.Value > 8 Then
             msgb = MsgBox("Warning: niter is very high for a reverse fractal. This may cause your computer to crash. Continue?", MsgBoxStyle.OkCancel, "niter is too high")
             If msgb <> MsgBoxResult.Ok Then
-                Exit Sub
+                Return False
             End If
         End If
 
@@ -422,11 +425,11 @@ Public Class main
         End If
 
         FileClose(1)
-
-    End Sub
+        Return True
+    End Function
 
     Private Sub lancer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lancer.Click
-        sauvegarder_config(Application.StartupPath + "\fractor\donnees.txt")
+        If Not sauvegarder_config(Application.StartupPath + "\fractor\donnees.txt") Then Exit Sub
         ' The working directory is the renderer's folder, so relative paths in the configuration
         ' resolve there, such as galerie\ and clrscle.fc.
         fp.StartInfo.WorkingDirectory = Path.Combine(Application.StartupPath, "fractor")

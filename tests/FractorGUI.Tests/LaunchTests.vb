@@ -34,6 +34,16 @@ Public Class LaunchTests
         Assert.Equal(0, f.fp.ExitCode)
         Dim scale = Written("clrscle.fc")
         Assert.Equal({"250;0;100", "103"}, {scale(0), scale(1).Split(";"c)(2)})
+
+        ' Cancel on the warning for a Reverse type with niter above 8 starts no renderer.
+        Dim started = f.fp.Id
+        f.ftype.Text = "Reverse Julia" : f.niter.Value = 9
+        Dim shown = Answer(Sub()
+                               f.lancer.PerformClick()
+                               Pump(1500)
+                           End Sub, Press("Cancel"))
+        Assert.Contains("niter is very high", shown.Single())
+        Assert.Equal(started, f.fp.Id)
     End Sub
 
     <Fact>
