@@ -133,7 +133,7 @@ Public Class main
                 chaine = Flecture.ReadLine
                 tabstr = chaine.Split(";")
                 buf = chaine.ToCharArray()(0)
-                ' Setting ftype.Text raises TextChanged, and ftype_CheckedChanged then resets niter
+                ' Setting ftype.Text raises TextChanged, and ftype_TextChanged then resets niter
                 ' and jmpval and may clear tmultiple_active. The values below must be assigned after
                 ' ftype.Text, or the handler's defaults would replace them.
                 niter.Enabled = False
@@ -257,7 +257,7 @@ Public Class main
         points.Enabled = False
         points_browse.Enabled = False
         creer_points.Enabled = False
-        ' Raises ftype_CheckedChanged, which sets the enabled state of the point fields and the
+        ' Raises ftype_TextChanged, which sets the enabled state of the point fields and the
         ' multiple-mode checkbox for Julia.
         ftype.Text = "Julia"
         niter.Enabled = False
@@ -273,7 +273,7 @@ Public Class main
         Randomize()
     End Sub
 
-    Private Sub ftype_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ftype.TextChanged
+    Private Sub ftype_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ftype.TextChanged
         niter.Enabled = False
         jmpval.Enabled = False
 
