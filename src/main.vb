@@ -442,7 +442,7 @@ Public Class main
     End Sub
 
     Private Sub rapide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rapide.Click
-        Dim p(1) As Double
+        Dim p() As Double
         p = calc_point()
         pointcalcul_x.Text = n2s(p(0))
         pointcalcul_y.Text = n2s(p(1))
@@ -472,9 +472,9 @@ Public Class main
             xtmp = x
             ytmp = y
             For n = 0 To 255
-                Dim tmptmp As Double = xtmp
+                Dim xprev As Double = xtmp
                 xtmp = xtmp * xtmp - ytmp * ytmp + x
-                ytmp = 2.0 * tmptmp * ytmp + y
+                ytmp = 2.0 * xprev * ytmp + y
                 ' Compares the squared modulus with 2, so the escape radius is sqrt(2), not the
                 ' usual 2.
                 If (xtmp * xtmp + ytmp * ytmp > 2.0) Then Exit For
